@@ -9,6 +9,7 @@ Partial Public Class ModifyDefaultOptions
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        InitializeMe()
 
     End Sub
 
