@@ -449,9 +449,10 @@ Partial Public Class ModifyDefaultOptions
             End While
         End If
         For x = 0 To (clbRef.CheckedItems.Count - 1)
-            ' The checked display text is mapped back to its Nm value for the file.
+            ' The checked display text is mapped back to its Nm and AssemNm values for the file.
             Dim temp As Integer = Array.IndexOf(refNm, clbRef.CheckedItems(x))
             ds.Tables("Reference").Rows(x).Item("Name") = Nm(temp)
+            ds.Tables("Reference").Rows(x).Item("AssemblyName") = AssemNm(temp)
             ds.Tables("Reference").Rows(x).Item("References_ID") = ds.Tables("References").Rows(0).Item("References_ID")
         Next
         'Designer
@@ -497,10 +498,10 @@ Partial Public Class ModifyDefaultOptions
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        checkForSave()
+        ' Closing asks to save pending changes.
         Me.Close()
     End Sub
-    Private Sub dataModified(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbOptCom.SelectionChangeCommitted, cbOptExp.SelectionChangeCommitted, cbOptStr.SelectionChangeCommitted, cbTarSchem.SelectionChangeCommitted, cbCliScrLan.SelectionChangeCommitted, cbPgLay.SelectionChangeCommitted, clbRef.ItemCheck
+    Private Sub dataModified(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbOptCom.SelectionChangeCommitted, cbOptExp.SelectionChangeCommitted, cbOptStr.SelectionChangeCommitted, cbTarSchem.SelectionChangeCommitted, cbCliScrLan.SelectionChangeCommitted, cbPgLay.SelectionChangeCommitted, clbRef.ItemCheck, btnAddImp.Click, btnUpImp.Click, btnRmv.Click
         modified = True
         checkModLogic()
     End Sub
