@@ -33,9 +33,9 @@ Public Class ConnectTests
     <Fact>
     Public Sub OtherNamesAndOptionsAreNotHandled()
         NewInstallFolder()
-        Assert.False(Exec("Beta2ModifyDefaultOptionsAddIn.Connect.Other", vsCommandExecOption.vsCommandExecOptionDoDefault, DialogResult.No))
+        Assert.False(Exec("Beta2ModifyDefaultOptionsAddIn.Connect.Other", vsCommandExecOption.vsCommandExecOptionDoDefault))
         Assert.False(Opened)
-        Assert.False(Exec(CommandName, vsCommandExecOption.vsCommandExecOptionPromptUser, DialogResult.No))
+        Assert.False(Exec(CommandName, vsCommandExecOption.vsCommandExecOptionPromptUser))
         Assert.False(Opened)
     End Sub
 End Class

@@ -12,6 +12,8 @@ Module Host
 
     ''' <summary>The texts of the message boxes shown during the last command.</summary>
     Public ReadOnly Boxes As New List(Of String)
+    ''' <summary>The button that answers message boxes; each command starts with No.</summary>
+    Public Answer As DialogResult
     ''' <summary>Whether the last command opened the dialog, and whether it was modal.</summary>
     Public Opened, OpenedModal As Boolean
 
@@ -34,10 +36,11 @@ Module Host
 
     ''' <summary>
     ''' Calls Exec on the add-in made by its ProgId. When the dialog opens, the steps run on it in
-    ''' turn and it is then closed; every message box is answered with answer. Returns handled.
+    ''' turn and it is then closed, unless a step closed it. Returns handled.
     ''' </summary>
-    Function Exec(ByVal name As String, ByVal execOption As vsCommandExecOption, ByVal answer As DialogResult, ByVal ParamArray steps As Action(Of Form)()) As Boolean
+    Function Exec(ByVal name As String, ByVal execOption As vsCommandExecOption, ByVal ParamArray steps As Action(Of Form)()) As Boolean
         Boxes.Clear()
+        Answer = DialogResult.No
         Opened = False
         Dim failure As Exception = Nothing
         Dim boxCloser As New Timer With {.Interval = 50}
@@ -46,7 +49,7 @@ Module Host
                 For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If box.GetType().Name = "MessageBoxForm" Then
                         Boxes.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                        box.DialogResult = answer
+                        box.DialogResult = Answer
                     End If
                 Next
             End Sub
@@ -65,7 +68,7 @@ Module Host
                 Catch ex As Exception
                     failure = ex
                 End Try
-                dialog.Close()
+                If dialog.DialogResult = DialogResult.None Then dialog.Close()
             End Sub
         boxCloser.Start()
         driver.Start()
@@ -81,8 +84,44 @@ Module Host
         Return handled
     End Function
 
-    ''' <summary>Runs the command as the Tools menu does, answering message boxes with No.</summary>
+    ''' <summary>Runs the command as the Tools menu does.</summary>
     Function Run(ByVal ParamArray steps As Action(Of Form)()) As Boolean
-        Return Exec(CommandName, vsCommandExecOption.vsCommandExecOptionDoDefault, DialogResult.No, steps)
+        Return Exec(CommandName, vsCommandExecOption.vsCommandExecOptionDoDefault, steps)
     End Function
+
+    ''' <summary>The dialog's control of that name.</summary>
+    Function Find(ByVal dialog As Form, ByVal name As String) As Object
+        Return dialog.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Selects the tree node with that text, as a click on it does.</summary>
+    Sub Pick(ByVal dialog As Form, ByVal text As String)
+        Dim tree As TreeView = Find(dialog, "tvProjects")
+        Dim nodes As New List(Of TreeNode)(tree.Nodes.Cast(Of TreeNode))
+        Dim i As Integer
+        While nodes(i).Text <> text
+            nodes.AddRange(nodes(i).Nodes.Cast(Of TreeNode))
+            i += 1
+        End While
+        tree.SelectedNode = nodes(i)
+    End Sub
+
+    ''' <summary>Chooses an item of a combo box as the user does, which commits the change.</summary>
+    Sub Choose(ByVal dialog As Form, ByVal comboName As String, ByVal item As String)
+        Dim combo As ComboBox = Find(dialog, comboName)
+        combo.SelectedItem = item
+        Raise(combo, "OnSelectionChangeCommitted", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Brings up the tab that holds the button and clicks it.</summary>
+    Sub Click(ByVal dialog As Form, ByVal buttonName As String)
+        Dim button As Button = Find(dialog, buttonName)
+        If TypeOf button.Parent Is TabPage Then CType(Find(dialog, "tcOptions"), TabControl).SelectedTab = button.Parent
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Raises an event of a control through its protected On method.</summary>
+    Sub Raise(ByVal control As Control, ByVal method As String, ByVal args As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+    End Sub
 End Module
