@@ -237,6 +237,8 @@ Partial Public Class ModifyDefaultOptions
             tcOptions.Enabled = False
             Me.Text = "Modify Default Options"
             lblDescTxt.Text = ""
+            modified = False
+            checkModLogic()
             Exit Sub
         End If
         ' The dataset is emptied and its changes accepted before reading, so rows from the
@@ -292,6 +294,7 @@ Partial Public Class ModifyDefaultOptions
         'Imports
 
         lbImp.Items.Clear()
+        lbImp_SelectedIndexChanged(lbImp, EventArgs.Empty)
         Try
             Dim x As Integer
             For x = 0 To ds.Tables("Import").Rows.Count

@@ -127,11 +127,16 @@ Public Class DialogTests
                 Click(d, "btnRmv")
                 enabled.Add(Find(d, "btnRmv").Enabled)
                 Click(d, "btnSave")
+                list.SelectedItem = "System.Data"
+                Raise(list, "OnDoubleClick", EventArgs.Empty)
+                Pick(d, "Class Library")
+                enabled.Add(Find(d, "btnRmv").Enabled)
+                enabled.Add(Find(d, "btnUpImp").Enabled)
             End Sub)
         Dim template As String = Wizard("ConsoleApplication", "ConsoleApplication.vbproj")
         Assert.Equal({"Microsoft.VisualBasic", "System", "System.Collections.Specialized", "System.Data", "System.Text", "System.IO"},
                      XDocument.Load(template).Descendants("Import").Select(Function(i) i.Attribute("Namespace").Value))
-        Assert.Equal({False, True, True, True, False}, enabled)
+        Assert.Equal({False, True, True, True, False, False, False}, enabled)
         Assert.Empty(Boxes)
     End Sub
 
@@ -204,12 +209,17 @@ Public Class DialogTests
                 Choose(d, "cbOptStr", "On")
                 Answer = DialogResult.Yes
                 Pick(d, "Class Library")
+                Choose(d, "cbOptStr", "On")
+                Answer = DialogResult.No
+                Pick(d, "Library Projects")
+                enabled.Add(Find(d, "btnSave").Enabled)
+                Pick(d, "Windows Application")
             End Sub)
-        Assert.Equal({False, True}, enabled)
+        Assert.Equal({False, True, False}, enabled)
         Assert.Equal("Off", strictAfterNo)
         Assert.Equal("On", Setting(template, "OptionStrict"))
         Dim question As String = "Would you like to save changes made to the ""Windows Application"" default options?"
-        Assert.Equal({question, question}, Boxes)
+        Assert.Equal({question, question, question.Replace("Windows Application", "Class Library")}, Boxes)
     End Sub
 
     <Fact>
