@@ -133,11 +133,13 @@ Partial Public Class ModifyDefaultOptions
                             End If
                             temString = temReader.ReadLine
                         End While
+                        temReader.Close()
                         addChild(itemTitle, itemDesc, path, Parent)
                     End If
 
                     rdLine = vsFile.ReadLine
                 End While
+                vsFile.Close()
             Else
                 ' The last argument is the tree image index. checkForOrig after each entry backs
                 ' up that template once.

@@ -22,7 +22,7 @@ Public Class MyTokenizer
         n = InStr(str, tk)
         If n > 0 Then
             nextItem = Left(str, n - 1)
-            str = Right(str, str.Length - n)
+            str = Right(str, str.Length - n - tk.Length + 1)
         Else
             nextItem = str
             str = ""

@@ -42,6 +42,12 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub TheTokenizerSkipsTheWholeSeparator()
+        Dim tokens As New MyTokenizer("a, b, c", ", ")
+        Assert.Equal({"a", "b", "c", ""}, {tokens.nextItem, tokens.nextItem, tokens.nextItem, tokens.nextItem})
+    End Sub
+
+    <Fact>
     Public Sub AMissingTemplateWarnsWhenBackedUpAndWhenRead()
         File.Delete(Wizard("WindowsService", "WindowsService.vbproj"))
         Dim tabsEnabled As Boolean = True
