@@ -345,15 +345,16 @@ Partial Public Class ModifyDefaultOptions
         End Try
         Try
             Dim x As Integer
+            Dim refName As String
             For x = 0 To ds.Tables("Reference").Rows.Count
-                Me.Name = CType(ds.Tables("Reference").Rows(x).Item("Name"), String)
+                refName = CType(ds.Tables("Reference").Rows(x).Item("Name"), String)
                 ' A template Name found in Nm is shown by its display text. Otherwise the raw name
                 ' is looked up in the list unchanged.
-                listCount = Array.IndexOf(Nm, Me.Name)
+                listCount = Array.IndexOf(Nm, refName)
                 If listCount >= 0 Then
-                    Me.Name = refNm(listCount)
+                    refName = refNm(listCount)
                 End If
-                listCount = clbRef.Items.IndexOf(Me.Name)
+                listCount = clbRef.Items.IndexOf(refName)
                 If listCount >= 0 Then
                     clbRef.SetItemChecked(listCount, True)
                 End If
