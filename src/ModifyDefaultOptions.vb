@@ -306,7 +306,7 @@ Partial Public Class ModifyDefaultOptions
         End Try
 
         'Reference
-        Dim path As String
+        Dim refEntry As String
         Dim mToken As MyTokenizer
         Dim listCount As Integer
         Dim itemTrav As IDictionaryEnumerator
@@ -324,8 +324,8 @@ Partial Public Class ModifyDefaultOptions
             Dim refFile As New System.Resources.ResourceReader(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("Beta2ModifyDefaultOptionsAddIn.ReferenceValues.resources"))
             itemTrav = refFile.GetEnumerator()
             While itemTrav.MoveNext()
-                path = itemTrav.Value.ToString
-                mToken = New MyTokenizer(path, "|")
+                refEntry = itemTrav.Value.ToString
+                mToken = New MyTokenizer(refEntry, "|")
                 refNm(listCount) = mToken.nextItem
                 Nm(listCount) = mToken.nextItem
                 AssemNm(listCount) = mToken.nextItem
