@@ -95,7 +95,6 @@ Partial Public Class ModifyDefaultOptions
                 ' Nothing compares equal to "".
                 While Not (rdLine = "")
                     Dim mToken As New MyTokenizer(rdLine, "|")
-                    Dim ti As New TemplateInfo
                     ' The fields are separated by "|". The first field is the path relative to
                     ' this folder, the third is the title and the fifth is the description. The
                     ' remaining fields are read and discarded.
