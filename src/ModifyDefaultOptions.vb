@@ -232,8 +232,7 @@ Partial Public Class ModifyDefaultOptions
         currNode = tvProjects.SelectedNode
         ti = currNode.Tag
         ' The Restore button is enabled only when a ".orig" backup sits beside the template file.
-        ' Xor True negates the test, so an empty Dir result means no backup.
-        btnRestore.Enabled = (Dir(ti.ProjFileLoc & ".orig") = "") Xor True
+        btnRestore.Enabled = Dir(ti.ProjFileLoc & ".orig") <> ""
         If Not (ti.ItemType = "ProjectFile") Then
             tcOptions.Enabled = False
             Me.Text = "Modify Default Options"
